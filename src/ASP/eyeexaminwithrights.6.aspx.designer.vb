@@ -2,32 +2,6 @@ Namespace ASP
 Partial Public Class emr_eyeexaminwithrights_aspx
     Inherits Global.EyeExaminWithRights
 
-    Protected WithEvents hdntxtaddPMTLDial As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    Protected WithEvents ddladdAccLDial As Global.System.Web.UI.WebControls.DropDownList
-
-    Protected WithEvents UpdatePanel3 As Global.System.Web.UI.UpdatePanel
-
-    Protected WithEvents tab3_1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    Protected WithEvents txtTonoOM As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    Protected WithEvents txtTonoCT As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    Protected WithEvents txtTonoNPL As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    Protected WithEvents txtTonoComments As Global.System.Web.UI.HtmlControls.HtmlTextArea
-
-    Protected WithEvents txtConfrontOD As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    Protected WithEvents txtConfrontOS As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    Protected WithEvents txtSchRE As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    Protected WithEvents hdnSchRE As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    Protected WithEvents SelcDuctRE As Global.System.Web.UI.HtmlControls.HtmlSelect
-
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdntxtaddPMTLDial() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         Dim result As Global.System.Web.UI.HtmlControls.HtmlInputHidden

@@ -9,61 +9,6 @@ Namespace ASP
 Partial Public Class emr_eyeexaminwithrights_aspx
     Inherits Global.EyeExaminWithRights
 
-    '''<summary>
-    '''tableTonoMetry1 control.
-    '''</summary>
-    Protected WithEvents tableTonoMetry1 As Global.System.Web.UI.HtmlControls.HtmlTable
-
-    '''<summary>
-    '''txtCctRE control.
-    '''</summary>
-    Protected WithEvents txtCctRE As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtSchLE control.
-    '''</summary>
-    Protected WithEvents txtSchLE As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''SelcDuctLE control.
-    '''</summary>
-    Protected WithEvents SelcDuctLE As Global.System.Web.UI.HtmlControls.HtmlSelect
-
-    '''<summary>
-    '''txtCctLE control.
-    '''</summary>
-    Protected WithEvents txtCctLE As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtAConstplus control.
-    '''</summary>
-    Protected WithEvents txtAConstplus As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtAConstPointVal control.
-    '''</summary>
-    Protected WithEvents txtAConstPointVal As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtREV control.
-    '''</summary>
-    Protected WithEvents txtREV As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtLEV control.
-    '''</summary>
-    Protected WithEvents txtLEV As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtREH control.
-    '''</summary>
-    Protected WithEvents txtREH As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''txtLEH control.
-    '''</summary>
-    Protected WithEvents txtLEH As Global.System.Web.UI.HtmlControls.HtmlInputText
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control117() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
