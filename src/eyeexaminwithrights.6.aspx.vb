@@ -409,7 +409,7 @@ Partial Class EyeExaminWithRights
                     IPConsDto.PatientNo = Request("pt_no")
                     IPConsDto.UserCode = Session("UserCode")
                     IPConsDto.CVSlno = Request("CvSlno")
-                    IPConsDto.TRSlno = Session("TrSlno")
+                    IPConsDto.TRSlno = Request("TrSlno")
                 End If
             End If
 

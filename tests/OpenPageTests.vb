@@ -34,7 +34,7 @@ Public Class OpenPageTests
         Dim browser As Browser = SignedIn("WE", "EYEEXAMALLFIELDS")
         browser.Open(PagePath & "?" & admission)
 
-        Assert.That(browser.Html, Does.Contain(">seen on the ward</textarea>"))
+        Assert.That(browser.Html.Contains(">seen on the ward</textarea>"))
         Assert.That(browser.Value("hidMode"), [Is].EqualTo("E"))
     End Sub
 
@@ -45,7 +45,7 @@ Public Class OpenPageTests
         Dim browser As Browser = SignedIn("WE", "EYEEXAMALLFIELDS")
         browser.Open(PagePath & "?" & admission)
 
-        Assert.That(browser.Html, Does.Contain("ShowError('Error','Failed to Load Spectacle Prescription.');"))
+        Assert.That(browser.Html.Contains("ShowError('Error','Failed to Load Spectacle Prescription.');"))
         Assert.That(LogText(), Does.Contain("Method : LoadData , Exception: Invalid Admit Date Exception Path : " & PagePath & "?" & admission))
     End Sub
 
@@ -68,7 +68,7 @@ Public Class OpenPageTests
         Dim browser As Browser = SignedIn("WE", "EYEEXAMALLFIELDS", "EYEEXAMARMIOPNCT", "EYEEXAMDIALATED", "EYEEXAMOTHERPROC", "EYEEXAMPHYEXAM")
         Dim html As String = browser.Open(PagePath & "?" & NewVisit(opnKey))
 
-        Assert.That(html, Does.Contain("$('#tab2').show();"))
+        Assert.That(html.Contains("$('#tab2').show();"))
         Assert.That(html, Does.Not.Contain("$('#tabMainEntry').css('display','none');"))
     End Sub
 
@@ -78,7 +78,7 @@ Public Class OpenPageTests
         Dim browser As Browser = SignedIn("WE")
         Dim html As String = browser.Open(PagePath & "?" & NewVisit(opnKey))
 
-        Assert.That(html, Does.Contain("id=""hidMode"""))
+        Assert.That(html.Contains("id=""hidMode"""))
         Assert.That(html, Does.Not.Contain("id=""TabSection""").And.Not.Contain("id=""btSave"""))
     End Sub
 
@@ -87,7 +87,7 @@ Public Class OpenPageTests
         Dim opnKey As Long
         Dim browser As Browser = SignedIn("CR", "EYEEXAMALLFIELDS")
         Dim html As String = browser.Open(PagePath & "?" & NewVisit(opnKey) & "&EntryFrom=CD")
-        Assert.That(html, Does.Contain("id=""btSave"""))
+        Assert.That(html.Contains("id=""btSave"""))
 
         html = browser.Open(PagePath & "?" & NewVisit(opnKey))
         Assert.That(html, Does.Not.Contain("id=""btSave"""))
@@ -101,7 +101,7 @@ Public Class OpenPageTests
         Dim html As String = browser.Open(PagePath & "?" & visit)
 
         Assert.That(browser.Url, Does.StartWith(Root & "/SignIn.aspx?ReturnUrl="))
-        Assert.That(html, Does.Contain("name=""UserCode"""))
+        Assert.That(html.Contains("name=""UserCode"""))
     End Sub
 
 End Class

@@ -39,6 +39,8 @@ Namespace Cylaza.Mediware.CAS.Domain
 
         ''' <summary>
         ''' Each column with the value the Dto holds for it; a property left Nothing is not written.
+        ''' The page doubles the quotes of typed text for an SQL literal; the values go in as
+        ''' parameters, so a doubled quote is stored as the one quote typed.
         ''' </summary>
         Private Shared Function Columns(ByVal Dto As SpectacleDto) As Dictionary(Of String, Object)
             Dim all As New Dictionary(Of String, Object) From {
@@ -477,7 +479,11 @@ Namespace Cylaza.Mediware.CAS.Domain
             }
             Dim given As New Dictionary(Of String, Object)
             For Each pair As KeyValuePair(Of String, Object) In all
-                If pair.Value IsNot Nothing Then given.Add(pair.Key, pair.Value)
+                If TypeOf pair.Value Is String Then
+                    given.Add(pair.Key, CStr(pair.Value).Replace("''", "'"))
+                ElseIf pair.Value IsNot Nothing Then
+                    given.Add(pair.Key, pair.Value)
+                End If
             Next
             Return given
         End Function
