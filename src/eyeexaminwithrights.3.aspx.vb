@@ -88,7 +88,7 @@ Partial Class EyeExaminWithRights
                     objGenFun.RunScript(Me, " $('#tab3').show();", True)
                     objGenFun.RunScript(Me, " $('#tabdialated').find('a').addClass('active');", True)
                 ElseIf getList.Item(0) = 4 Then
-                    objGenFun.RunScript(Me, " $('#tab4').show();", True)
+                    objGenFun.RunScript(Me, " $('#tab6').show();", True)
                     objGenFun.RunScript(Me, " $('#tabOtherProcdure').find('a').addClass('active');", True)
                 ElseIf getList.Item(0) = 5 Then
                     objGenFun.RunScript(Me, " $('#tab5').show();", True)

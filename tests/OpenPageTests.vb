@@ -60,6 +60,12 @@ Public Class OpenPageTests
         ' The scripts run after the panels they show exist.
         Assert.That(html.IndexOf("$('#tab2').show();"), [Is].GreaterThan(html.IndexOf("id=""tab2""")))
         Assert.That(html, Does.Contain("id=""TabSection""").And.Contain("id=""btSave"""))
+
+        ' Right 4 alone opens the Contact Lens panel its header links.
+        browser = SignedIn("CR", "EYEEXAMOTHERPROC")
+        html = browser.Open(PagePath & "?" & NewVisit(opnKey) & "&EntryFrom=CD")
+        Assert.That(html, Does.Contain("<a href='#tab6'>Contact Lens</a>").And.Contain("id=""tab6""").And.Contain("$('#tab6').show();"))
+        Assert.That(html, Does.Contain("$('#tabOtherProcdure').find('a').addClass('active');").And.Not.Contain("$('#tab4').show();"))
     End Sub
 
     <Test>

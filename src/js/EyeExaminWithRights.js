@@ -92,10 +92,17 @@ $(document).on('click', '#TabSection a', function (e) {
     $('#TabSection a').removeClass('active').each(function () { $($(this).attr('href')).hide(); });
     $($(this).attr('href')).show();
     $(this).addClass('active');
+    showDilatedWithTab3();
 });
+
+// tab3_1, the dilated refraction, belongs to the Orthoptic Check Up panel tab3: it shows and hides with it.
+function showDilatedWithTab3() {
+    $('#tab3_1').css('display', $('#tab3').css('display'));
+}
 
 // ASP.NET AJAX calls pageLoad after the full load and after every partial postback.
 function pageLoad() {
     showHiddenValues();
     setUpChart();
+    showDilatedWithTab3();
 }
