@@ -548,7 +548,7 @@ Partial Class EyeExaminWithRights
                     Return Save
                 End If
             End If
-            Save = True
+            If Not Save Then RunScript("ShowError('Error','Failed to Save Spectacle Prescription.');")
             Return Save
         Catch ex As Exception
             gen.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")

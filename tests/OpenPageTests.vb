@@ -69,6 +69,19 @@ Public Class OpenPageTests
     End Sub
 
     <Test>
+    Public Sub RightEyeFieldsStandBeforeTheLeftEye()
+        Dim opnKey As Long
+        Dim html As String = SignedIn("WE", "EYEEXAMALLFIELDS").Open(PagePath & "?" & NewVisit(opnKey))
+
+        ' The OD column comes first; in the ocular movement row the OS label stands between the eyes.
+        For Each field As String In {"txtOphthalmology", "txtGonioscopy", "txtOcularMove"}
+            Assert.That(html.IndexOf("id=""" & field & "R"""), [Is].LessThan(html.IndexOf("id=""" & field & "L""")), field)
+        Next
+        Dim label As Integer = html.IndexOf(">OS<", html.IndexOf("id=""txtOcularMoveR"""))
+        Assert.That(label, [Is].LessThan(html.IndexOf("id=""txtOcularMoveL""")))
+    End Sub
+
+    <Test>
     Public Sub AllFiveRightsOpenTheRefractionTab()
         Dim opnKey As Long
         Dim browser As Browser = SignedIn("WE", "EYEEXAMALLFIELDS", "EYEEXAMARMIOPNCT", "EYEEXAMDIALATED", "EYEEXAMOTHERPROC", "EYEEXAMPHYEXAM")

@@ -57,6 +57,11 @@ Public Class SaveTests
         Dim stored As DataTable = Rows(opnKey)
         Assert.That(stored.Rows.Count, [Is].EqualTo(1))
         Assert.That({stored.Rows(0)("EEC_tbutR"), stored.Rows(0)("EEC_softR"), stored.Rows(0)("US_CODE")}, [Is].EqualTo({"9 s", "N", user}))
+
+        ' The row is gone when the next save updates it: nothing is updated, and the page says so.
+        Query("DELETE FROM eye_examination WHERE OPN_KEY=@p0", opnKey)
+        html = browser.PostBack("btSave", Values("txttbutR", "8 s"))
+        Assert.That(html, Does.Contain("ShowError('Error','Failed to Save Spectacle Prescription.');").And.Not.Contain("ShowSuccess();"))
     End Sub
 
     <Test>

@@ -292,9 +292,8 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
             ctrl.Name = "txttbutL"
             ctrl.ID = "txttbutL"
-            ' This field accepts at most 5 characters in the browser, while its right-eye
-            ' counterpart accepts 15.
-            ctrl.MaxLength = 5
+            ' Like its right-eye counterpart, this field accepts at most 15 characters in the browser.
+            ctrl.MaxLength = 15
             Return ctrl
         End Function
 

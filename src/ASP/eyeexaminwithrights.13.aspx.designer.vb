@@ -655,11 +655,11 @@ Partial Public Class emr_eyeexaminwithrights_aspx
 
         __ctrl.Add(__ctrl1)
 
-        __ctrl1 = Me.__BuildControl__control348
+        __ctrl1 = Me.__BuildControl__control349
 
         __ctrl.Add(__ctrl1)
 
-        __ctrl1 = Me.__BuildControl__control349
+        __ctrl1 = Me.__BuildControl__control348
 
         __ctrl.Add(__ctrl1)
 
@@ -791,11 +791,11 @@ Partial Public Class emr_eyeexaminwithrights_aspx
 
         __ctrl.Add(__ctrl1)
 
-        __ctrl1 = Me.__BuildControl__control353
+        __ctrl1 = Me.__BuildControl__control354
 
         __ctrl.Add(__ctrl1)
 
-        __ctrl1 = Me.__BuildControl__control354
+        __ctrl1 = Me.__BuildControl__control353
 
         __ctrl.Add(__ctrl1)
 
