@@ -25,7 +25,6 @@ Partial Public Class EyeExaminWithRights
         ' Substring throws here, outside the Try, so the caller gets the exception rather than "".
         Dim classificaiton = ImageData.Substring(0, ImageData.IndexOf(","))
         ImageData = ImageData.Substring(ImageData.IndexOf(",") + 1)
-        Dim objGenFun As New GenFunction
         ' Invalid base64 also throws before the Try and is not logged.
         Dim data As Byte() = Convert.FromBase64String(ImageData)
         Try
@@ -34,7 +33,6 @@ Partial Public Class EyeExaminWithRights
             Dim objHospitalSettingsDto As New Cylaza.Mediware.CAS.Core.HospitalSettingsDto
             Dim objPatientFileBLL As New PatientFileBLL
             Dim FtpImagePath, FtpUsername, FtpPWD, FileFullName As String
-            Dim StDateTime As DateTime
 
             objHospitalSettingsDto = objHospSetSelectBLL.GetHospitalSettings
             ImageFilePath = objPatientFileBLL.GetScannedFilePath(PatientId)
@@ -58,7 +56,7 @@ Partial Public Class EyeExaminWithRights
 
             ' The timestamp plus Rnd suffix keeps repeated saves of the same UniqueId from
             ' overwriting each other.
-            FileFullName = "/" & PatientId & "/DiplopiaChart/" & UniqueId & "_" & StDateTime.Now.ToString("yyyyMMddhhmmss") & Rnd(4000) & ".png"
+            FileFullName = "/" & PatientId & "/DiplopiaChart/" & UniqueId & "_" & DateTime.Now.ToString("yyyyMMddhhmmss") & Rnd(4000) & ".png"
             ' The patient folder must exist before the upload. If creation returns False, control
             ' falls through to Return "".
             Dim folderAdded = objGenFun.FtpCreateFolder(FtpImagePath, FtpUsername, FtpPWD, "/" & PatientId & "/DiplopiaChart")
@@ -89,8 +87,7 @@ Partial Public Class EyeExaminWithRights
             ' On any download error this logs and returns Nothing, not an empty string.
             Return "data:image/png;base64, " & Convert.ToBase64String(GetImageFromUrl(sFile))
         Catch ex As Exception
-            Dim fun As New GenFunction
-            fun.AddToLogFile("Method : " & MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
+            objGenFun.AddToLogFile("Method : " & MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
         End Try
         Return Nothing
     End Function

@@ -21,8 +21,6 @@ Partial Public Class EyeExaminWithRights
     ''' </summary>
     Sub LoadData()
         Dim objSpectacle As New SpectacleBLL()
-        Dim objOpConsult As New OpConsultDto()
-        Dim objOpConsultBll As New OpConsultBLL()
         Dim objSettingsbll As New SettingsBLL()
         Dim objHosSetts As New HospitalSettingsDto
         ' Starts empty; each branch replaces it with the lookup result, and the row count test
@@ -30,7 +28,6 @@ Partial Public Class EyeExaminWithRights
         Dim dtbl As DataTable = New DataTable
         Dim objIPconsult As New IPConsultDto
         Dim objIPBLL As New IPConsultBLL()
-        Dim objGen As New GenFunction
 
         ' Everything from the settings read to the last field shares this Try. A bad admission
         ' date, a missing column or an unknown list value all end filling at that point and show
@@ -54,7 +51,7 @@ Partial Public Class EyeExaminWithRights
                 ' Admitdate must follow dd/MM/yyyy: day and month as two digits, year as four,
                 ' separated by slashes. A value that does not parse throws here, which the catch
                 ' turns into the load error, so no field is filled.
-                If Not objGen.ConvertToDate(Request("Admitdate"), dtAdmdate, "dd/MM/yyyy") Then
+                If Not objGenFun.ConvertToDate(Request("Admitdate"), dtAdmdate, "dd/MM/yyyy") Then
                     Throw New Exception("Invalid Admit Date")
                 End If
                 objIPconsult = objIPBLL.GetIPConsultation(Request("IPno"), Request("pt_no"), Request("DoCode"), dtAdmdate, Request("CvSlno"), Request("TrSlno"), Date.MinValue)

@@ -10,7 +10,6 @@ Partial Class EyeExaminWithRights
 
     Private Function Save() As Boolean
         Dim transactionDate As DateTime
-        Dim gen As New GenFunction
         Dim SpectacleBllObj As New Cylaza.Mediware.CAS.Domain.SpectacleBLL
         Dim OpConsDto As New Cylaza.Mediware.CAS.Core.OpConsultDto
         Dim OpConsBll As New Cylaza.Mediware.CAS.Domain.OpConsultBLL
@@ -30,7 +29,7 @@ Partial Class EyeExaminWithRights
                 SpectacleDTOObj.opn_key = OpConsDto.OpnKey
                 SpectacleDTOObj.Pat_type = "O"
             Else
-                If gen.ConvertToDate(Request("Admitdate"), transactionDate, "dd/MM/yyyy") = False Then
+                If objGenFun.ConvertToDate(Request("Admitdate"), transactionDate, "dd/MM/yyyy") = False Then
                     Throw New Exception("Invalid Admit Date")
                 End If
                 IPConsDto = IPConsultBll.GetIPConsultation(Request("IPno"), Request("pt_no"), Request("DoCode"), transactionDate, Request("CvSlno"), Request("TrSlno"), DateTime.MinValue)
@@ -389,7 +388,7 @@ Partial Class EyeExaminWithRights
                 OpConsDto.PatientNo = Request("pt_no")
                 OpConsDto.UserCode = Session("UserCode")
                 If Request("OPIP") = "OP" Then
-                    If gen.ConvertToDate(Request("VisitDate"), transactionDate, "dd/MM/yyyy") = False Then
+                    If objGenFun.ConvertToDate(Request("VisitDate"), transactionDate, "dd/MM/yyyy") = False Then
                         Throw New Exception("Invalid Visit Date")
                     End If
                     SpectacleDTOObj.VisitDate = transactionDate
@@ -399,7 +398,7 @@ Partial Class EyeExaminWithRights
                     OpConsDto.PatientNo = Request("pt_no")
                     OpConsDto.UserCode = Session("UserCode")
                 Else
-                    If gen.ConvertToDate(Request("Admitdate"), transactionDate, "dd/MM/yyyy") = False Then
+                    If objGenFun.ConvertToDate(Request("Admitdate"), transactionDate, "dd/MM/yyyy") = False Then
                         Throw New Exception("Invalid Admit Date")
                     End If
                     SpectacleDTOObj.VisitDate = transactionDate
@@ -551,7 +550,7 @@ Partial Class EyeExaminWithRights
             If Not Save Then RunScript("ShowError('Error','Failed to Save Spectacle Prescription.');")
             Return Save
         Catch ex As Exception
-            gen.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
+            objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
             RunScript("ShowError('Error','Failed to Save Spectacle Prescription.');")
             Save = False
             Return Save

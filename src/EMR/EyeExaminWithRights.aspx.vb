@@ -5,8 +5,6 @@ Partial Class EyeExaminWithRights
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Dim objSpect As New SpectacleBLL
-
         If Page.IsPostBack = False Then
             objGenFun.CheckSession()
 
@@ -23,7 +21,7 @@ Partial Class EyeExaminWithRights
         Dim getList As List(Of Integer) = LoadSpecificRights()
         ' An empty list hides the whole tab section and the save button.
         If getList.Count > 0 Then
-            Dim i As Integer = New Integer()
+            Dim i As Integer
             btSave.Visible = True
 
             ' Every panel is hidden first, so only the ones the rights allow are shown below.
