@@ -23,7 +23,7 @@ Partial Public Class EyeExaminWithRights
                                ByVal UniqueId As String) As String
         ' ImageData must be a data URL ("prefix,base64"). With no comma, IndexOf gives -1 and
         ' Substring throws here, outside the Try, so the caller gets the exception rather than "".
-        Dim classificaiton = ImageData.Substring(0, ImageData.IndexOf(","))
+        Dim prefix = ImageData.Substring(0, ImageData.IndexOf(","))
         ImageData = ImageData.Substring(ImageData.IndexOf(",") + 1)
         ' Invalid base64 also throws before the Try and is not logged.
         Dim data As Byte() = Convert.FromBase64String(ImageData)
@@ -61,8 +61,8 @@ Partial Public Class EyeExaminWithRights
             ' falls through to Return "".
             Dim folderAdded = objGenFun.FtpCreateFolder(FtpImagePath, FtpUsername, FtpPWD, "/" & PatientId & "/DiplopiaChart")
             If folderAdded = True Then
-                Dim filenameAndResultString As Boolean = objGenFun.FtpUploadFile(data, FtpImagePath & FileFullName, FtpUsername, FtpPWD)
-                If filenameAndResultString = True Then
+                Dim uploaded As Boolean = objGenFun.FtpUploadFile(data, FtpImagePath & FileFullName, FtpUsername, FtpPWD)
+                If uploaded = True Then
                     ' Returns only the path relative to the server root, so callers store it
                     ' without host or credentials.
                     Return FileFullName

@@ -6,7 +6,7 @@ Imports System.Web
 Partial Class EyeExaminWithRights
     Inherits System.Web.UI.Page
 
-#Region "SaveSummary Strat"
+#Region "Save"
 
     Private Function Save() As Boolean
         Dim transactionDate As DateTime
