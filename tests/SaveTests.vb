@@ -18,8 +18,9 @@ Public Class SaveTests
         Return browser
     End Function
 
+    ''' <summary>The outpatient rows of a visit: an admission may hold the same OPN_KEY.</summary>
     Private Shared Function Rows(ByVal OpnKey As Long) As DataTable
-        Return Query("SELECT * FROM eye_examination WHERE OPN_KEY=@p0", OpnKey)
+        Return Query("SELECT * FROM eye_examination WHERE OPN_KEY=@p0 AND PAT_TYPE IS NOT 'I'", OpnKey)
     End Function
 
     <Test>
@@ -59,7 +60,7 @@ Public Class SaveTests
         Assert.That({stored.Rows(0)("EEC_tbutR"), stored.Rows(0)("EEC_softR"), stored.Rows(0)("US_CODE")}, [Is].EqualTo({"9 s", "N", user}))
 
         ' The row is gone when the next save updates it: nothing is updated, and the page says so.
-        Query("DELETE FROM eye_examination WHERE OPN_KEY=@p0", opnKey)
+        Query("DELETE FROM eye_examination WHERE OPN_KEY=@p0 AND PAT_TYPE IS NOT 'I'", opnKey)
         html = browser.PostBack("btSave", Values("txttbutR", "8 s"))
         Assert.That(html, Does.Contain("ShowError('Error','Failed to Save Spectacle Prescription.');").And.Not.Contain("ShowSuccess();"))
     End Sub
@@ -71,8 +72,9 @@ Public Class SaveTests
         Dim browser As Browser = Opened(admission, user)
         Assert.That(browser.PostBack("btSave", Values("txttbutR", "11 s")).Contains("ShowSuccess();"))
 
-        Dim row As DataRow = Rows(opnKey).Rows(0)
-        Assert.That({row("PAT_TYPE"), row("IP_NO"), row("US_CODE"), row("VISIT_DATE")}, [Is].EqualTo({"I", admission.Split("&"c)(0).Substring(5), user, New Date(2026, 11, 30)}))
+        Dim ipNo As String = admission.Split("&"c)(0).Substring(5)
+        Dim row As DataRow = Query("SELECT * FROM eye_examination WHERE OPN_KEY=@p0 AND IP_NO=@p1", opnKey, ipNo).Rows(0)
+        Assert.That({row("PAT_TYPE"), row("US_CODE"), row("VISIT_DATE")}, [Is].EqualTo({"I", user, New Date(2026, 11, 30)}))
         browser.Open(PagePath & "?" & admission)
         Assert.That({browser.Value("txttbutR"), browser.Value("hidMode")}, [Is].EqualTo({"11 s", "E"}))
     End Sub
