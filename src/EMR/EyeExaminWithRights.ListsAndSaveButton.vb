@@ -242,7 +242,7 @@ Partial Public Class EyeExaminWithRights
         ' in the same request get different keys. RegisterClientScriptBlock outputs only the first
         ' block for a given type and key, so a repeated key would silently drop the later script.
         ' The final True wraps the text in script tags, so callers pass bare script.
-        ScriptManager.RegisterClientScriptBlock(Me, Me.GetType, DateTime.Now.ToString("yyyyMMddHHmmss") & CStr(Rnd(1500)), Script, True)
+        ScriptManager.RegisterClientScriptBlock(Me, Me.GetType, DateTime.Now.ToString("yyyyMMddHHmmss") & Rnd(1500), Script, True)
     End Sub
 
     ''' <summary>
