@@ -32,7 +32,7 @@ Public Class DiplopiaChartTests
         Dim files As String() = Directory.GetFiles(FtpFolder(patient & "/DiplopiaChart"))
         Assert.That(files.Length, [Is].EqualTo(1))
         Assert.That(File.ReadAllBytes(files(0)), [Is].EqualTo(Chart))
-        Dim stored As Object = Query("SELECT EEC_DIPCHART FROM eye_examination WHERE OPN_KEY=@p0 AND PAT_TYPE IS NOT 'I'", opnKey).Rows(0)(0)
+        Dim stored As Object = VisitRows(opnKey).Rows(0)("EEC_DIPCHART")
         Assert.That(stored, [Is].EqualTo("/" & patient & "/DiplopiaChart/" & Path.GetFileName(files(0))))
 
         Dim image As String = Regex.Match(browser.Html, "<img [^>]*id=""imgDiplopiachart""[^>]*>").Value
@@ -56,7 +56,7 @@ Public Class DiplopiaChartTests
         Dim browser As Browser = SaveChart("ftp://127.0.0.1:8329", patient, opnKey)
 
         Assert.That(browser.Html.Contains("ShowError('Error','Failed to Save Spectacle Prescription.');"))
-        Assert.That(Query("SELECT * FROM eye_examination WHERE OPN_KEY=@p0 AND PAT_TYPE IS NOT 'I'", opnKey).Rows.Count, [Is].EqualTo(0))
+        Assert.That(VisitRows(opnKey).Rows.Count, [Is].EqualTo(0))
     End Sub
 
 End Class

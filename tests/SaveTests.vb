@@ -18,11 +18,6 @@ Public Class SaveTests
         Return browser
     End Function
 
-    ''' <summary>The outpatient rows of a visit: an admission may hold the same OPN_KEY.</summary>
-    Private Shared Function Rows(ByVal OpnKey As Long) As DataTable
-        Return Query("SELECT * FROM eye_examination WHERE OPN_KEY=@p0 AND PAT_TYPE IS NOT 'I'", OpnKey)
-    End Function
-
     <Test>
     Public Sub NewOutpatientExaminationIsStoredAndShownAgain()
         Dim opnKey As Long, user As String = Nothing
@@ -32,7 +27,7 @@ Public Class SaveTests
                                                                "txtdryeyecomment", "O'Brien's tear film", "hdntxtsphPowerR", "-2.00"))
 
         Assert.That(html.Contains("ShowSuccess();"))
-        Dim stored As DataTable = Rows(opnKey)
+        Dim stored As DataTable = VisitRows(opnKey)
         Assert.That(stored.Rows.Count, [Is].EqualTo(1))
         Dim row As DataRow = stored.Rows(0)
         Assert.That({row("PAT_TYPE"), row("US_CODE"), row("VSC_SLNO"), row("DO_CODE")}, [Is].EqualTo({"O", user, visit.Split("&"c)(1).Substring(8), "D1"}))
@@ -55,7 +50,7 @@ Public Class SaveTests
         Dim html As String = browser.PostBack("btSave", Values("txttbutR", "9 s", "chksoftR", Nothing))
 
         Assert.That(html.Contains("ShowSuccess();"))
-        Dim stored As DataTable = Rows(opnKey)
+        Dim stored As DataTable = VisitRows(opnKey)
         Assert.That(stored.Rows.Count, [Is].EqualTo(1))
         Assert.That({stored.Rows(0)("EEC_tbutR"), stored.Rows(0)("EEC_softR"), stored.Rows(0)("US_CODE")}, [Is].EqualTo({"9 s", "N", user}))
 
@@ -98,7 +93,7 @@ Public Class SaveTests
         Dim html As String = browser.PostBack("btSave", Values("txttbutR", "14 s"))
 
         Assert.That(html.Contains("ShowError('Error','Failed to Save Spectacle Prescription.');"))
-        Assert.That(Rows(opnKey).Rows.Count, [Is].EqualTo(0))
+        Assert.That(VisitRows(opnKey).Rows.Count, [Is].EqualTo(0))
         Assert.That(LogText(), Does.Contain("Method : Save , Exception: Invalid Visit Date Exception Path : " & PagePath & "?" & visit))
     End Sub
 

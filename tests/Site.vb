@@ -48,6 +48,11 @@ Public Module Site
         Return "OPIP=OP&VisitNo=" & visit & "&pt_no=P" & visit & "&DoCode=D1&VisitDate=01/12/2026"
     End Function
 
+    ''' <summary>The examination rows of a visit: an admission may hold the same OPN_KEY.</summary>
+    Public Function VisitRows(ByVal OpnKey As Long) As DataTable
+        Return Query("SELECT * FROM eye_examination WHERE OPN_KEY=@p0 AND PAT_TYPE IS NOT 'I'", OpnKey)
+    End Function
+
     ''' <summary>A new inpatient admission; returns its query string.</summary>
     Public Function NewAdmission(ByRef OpnKey As Long) As String
         Dim ip As String = NewCode()
